@@ -102,8 +102,8 @@ Public Class FrmMain
             Ico2.Add(CType(FinalImage, Bitmap), New Bitmap(FinalImage.Width, FinalImage.Height, PixelFormat.Format1bppIndexed))
             Ico2.Save(SaveIconDialog.FileName)
 
-            ' Only the file name is passed on, so "C:\site\favicon.ico" becomes "favicon.ico".
-            Dim FrmHTML As FrmHTML = New FrmHTML(SaveIconDialog.FileName.Remove(0, SaveIconDialog.FileName.LastIndexOf("\") + 1))
+            ' Only the file name is passed on, so "C:\site\favicon.ico" or "/site/favicon.ico" becomes "favicon.ico".
+            Dim FrmHTML As FrmHTML = New FrmHTML(Path.GetFileName(SaveIconDialog.FileName))
             FrmHTML.ShowDialog(Me)
         End If
 
