@@ -1,14 +1,10 @@
 ' Stand-in for System.Drawing.IconLib's MultiIcon: only the members that FFHG calls.
-' A collection of named icons.
+' A collection of named icons; FFHG saves each SingleIcon itself, so this stand-in keeps none of them.
 Public Class MultiIcon
 
-    Private ReadOnly Icons As New List(Of SingleIcon)
-
-    'Add a new, empty icon under the given name
+    'Add a new, empty icon; its name is not written to the .ico file
     Public Function Add(ByVal Name As String) As SingleIcon
-        Dim Icon As New SingleIcon(Name)
-        Icons.Add(Icon)
-        Return Icon
+        Return New SingleIcon()
     End Function
 
 End Class

@@ -2,11 +2,9 @@
 ' One icon with its images, written as a Windows .ico file of 32-bit images with 1-bit AND masks.
 Public Class SingleIcon
 
-    Friend ReadOnly Name As String
     Private ReadOnly Images As New List(Of KeyValuePair(Of Bitmap, Bitmap))
 
-    Friend Sub New(ByVal Name As String)
-        Me.Name = Name
+    Friend Sub New()
     End Sub
 
     'Add an image; the mask's light pixels mark where the icon is transparent
