@@ -192,7 +192,7 @@ Partial Class FrmMain
         'OpenImageDialog
         '
         Me.OpenImageDialog.Filter = "Images|*.bmp;*.jpg;*.jpeg;*.gif;*.png;*.tif;*.ico|Bitmap (*.bmp)|*.bmp|GIF (*.gif" & _
-            ")|*.gif|JPEG (*.jpg, *.jpeg)|*.jpg|PNG (*.png)|*.png|TIFF (*.tif)|*.tif|Icon(*.ic" & _
+            ")|*.gif|JPEG (*.jpg, *.jpeg)|*.jpg;*.jpeg|PNG (*.png)|*.png|TIFF (*.tif)|*.tif|Icon(*.ic" & _
             "o)|*.ico"
         '
         'OutputGB

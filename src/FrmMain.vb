@@ -13,6 +13,7 @@ Public Class FrmMain
     Private Sub UpdatePreview()
         If SourceImage IsNot Nothing Then
             ImagePreviewPB.Image = SourceImage
+            If FinalImage IsNot Nothing Then FinalImage.Dispose()
             FinalImage = ResizeImage(SourceImage, AspectRatioCB.Checked)
             IconPreviewPB.Image = FinalImage
         Else
@@ -35,6 +36,8 @@ Public Class FrmMain
 
     'Open the selected image
     Private Sub ImagePathTB_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImagePathTB.TextChanged
+        ' The previous image is released first, so its file and its GDI resources are not held.
+        If SourceImage IsNot Nothing Then SourceImage.Dispose()
         Try
             If File.Exists(ImagePathTB.Text) Then
                 SourceImage = New Bitmap(ImagePathTB.Text)
@@ -73,6 +76,7 @@ Public Class FrmMain
                 Dim Width As Integer = InputImage.Width * 16 / InputImage.Height
                 Graphic.DrawImage(InputImage, CInt((16 - Width) / 2), 0, Width, 16)
             End If
+            Graphic.Dispose()
 
             Return FinalImage
         Else
