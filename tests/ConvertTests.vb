@@ -1,3 +1,6 @@
+' Mono's Windows Forms and libgdiplus are not safe to use from several threads at once, so the tests run one by one.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class ConvertTests
 
     <Fact>
