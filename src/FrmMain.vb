@@ -116,11 +116,11 @@ Public Class FrmMain
 
 #End Region
 
-    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitStripMenuItem.Click
+    Private Sub ExitStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitStripMenuItem.Click
         Close()
     End Sub
 
-    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutStripMenuItem.Click
+    Private Sub AboutStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutStripMenuItem.Click
         My.Forms.FrmAbout.ShowDialog(Me)
     End Sub
 
