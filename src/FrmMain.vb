@@ -100,11 +100,11 @@ Public Class FrmMain
 
         If SaveIconDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim Ico As New MultiIcon
-            Dim Ico2 As SingleIcon = Ico.Add("Frame")
+            Dim IcoFrame As SingleIcon = Ico.Add("Frame")
             ' FinalImage is built whenever an image loads, and Convert sits in OutputGB, which is
             ' enabled only then.
-            Ico2.Add(CType(FinalImage, Bitmap), New Bitmap(FinalImage.Width, FinalImage.Height, PixelFormat.Format1bppIndexed))
-            Ico2.Save(SaveIconDialog.FileName)
+            IcoFrame.Add(FinalImage, New Bitmap(FinalImage.Width, FinalImage.Height, PixelFormat.Format1bppIndexed))
+            IcoFrame.Save(SaveIconDialog.FileName)
 
             ' Only the file name is passed on, so "C:\site\favicon.ico" or "/site/favicon.ico" becomes "favicon.ico".
             Dim FrmHTML As FrmHTML = New FrmHTML(Path.GetFileName(SaveIconDialog.FileName))
